@@ -96,7 +96,9 @@ Public Class DemoTests
 
     <Fact>
     Public Sub ResizingTheWindowResizesTheFrameAndThePreview()
+        Dim frame As Size = demo.picFrame.Size
         demo.Size = New Size(demo.Width + 120, demo.Height + 60)
+        Assert.Equal(frame + New Size(120, 60), demo.picFrame.Size)
         Assert.Equal(demo.ClientRectangle.Width, demo.picFrame.Width)
         Assert.Equal(demo.StatusBar.Top, demo.picFrame.Bottom)
         Assert.Equal(New Rectangle(5, demo.picFrame.Top + 5, demo.picFrame.Width - 10, demo.picFrame.Height - 10), demo.MstBarcode1.Bounds)
