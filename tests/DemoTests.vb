@@ -49,6 +49,30 @@ Public Class DemoTests
     End Sub
 
     <Fact>
+    Public Sub EachTypeDrawsItsBarcodeAndAWrongTextDrawsAMessage()
+        Dim fitting() As String = {"123456789012", "1234567", "CODE39", "Code39", "CODE93", "Code93", "123456", "Code128", "CODE128", "Code128", "123456", "123-45", "12345678901", "0123456", "123456", "123456", "(01)12345678901231", "(01)12345678901231", "PDF417", "QR", "Aztec", "DM", "1234567890123", "978316148410", "123456", "123456", "Telepen", "12345", "1234", "(01)12345678901231", "(01)12345678901231", "12345", "12345", "1234567890123", "12345678901234567"}
+        For i As Integer = 0 To fitting.Length - 1
+            demo.cboBarcodeType.SelectedIndex = i
+            demo.txtBarcodeText.Text = fitting(i)
+            ' Micro PDF417 is not drawn: its note stands in the preview.
+            Assert.True((TallestMark() > 40) = (demo.cboBarcodeType.Text <> "Micro PDF417"), demo.cboBarcodeType.Text)
+        Next
+        demo.cboBarcodeType.SelectedIndex = 0
+        For Each wrong As String In {"", "ABC", "12345"}
+            demo.txtBarcodeText.Text = wrong
+            Assert.InRange(TallestMark(), 1, 40)
+        Next
+    End Sub
+
+    ''' <summary>The most dark pixels in one column of the preview: a bar is tall, a line of text is not.</summary>
+    Private Function TallestMark() As Integer
+        Using image As New Bitmap(demo.MstBarcode1.Width, demo.MstBarcode1.Height)
+            demo.MstBarcode1.DrawToBitmap(image, demo.MstBarcode1.ClientRectangle)
+            Return Enumerable.Range(0, image.Width).Max(Function(x) Enumerable.Range(0, image.Height).Count(Function(y) image.GetPixel(x, y).GetBrightness() < 0.5))
+        End Using
+    End Function
+
+    <Fact>
     Public Sub RotateAndAlignmentItemsSetTheValueAndTheButtonImage()
         demo.bt_Degree270.PerformClick()
         Assert.Equal(BaiqiSoft.BarcodeControl.Rotate.Degree270, demo.MstBarcode1.Rotate)
